@@ -933,7 +933,7 @@ Partial Class Form2
         Me.meintext.Name = "meintext"
         Me.meintext.Size = New System.Drawing.Size(434, 166)
         Me.meintext.TabIndex = 6
-        Me.meintext.Text = ""
+        Me.meintext.Text = My.Resources.Resources.Text
         '
         'verwendetecodierung
         '

@@ -59,10 +59,9 @@ Partial Public Class Form2
     Dim minitimer As Integer = 0 'ZAHLT DAS TIMER INTERVALL
 
     ''' <summary>
-    ''' a starts as one space, not an empty string. A length or emptiness check on it is therefore
-    ''' False until it is reassigned.
+    ''' a holds the credits text, which creditstimer types into cr one character a tick.
     ''' </summary>
-    Private a As String = " "
+    Private a As String = "Textlocker" & vbCrLf & vbCrLf & "Version: Alpha ~ 0.9.4.2" & vbCrLf & vbCrLf & "© by Tom Becker"
     Private xx As Integer = 0
 
     Dim opacityreg As String
