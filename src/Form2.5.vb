@@ -247,8 +247,8 @@ Partial Public Class Form2
         regwriter()
         stopboolean = False
         abbrechenboolean = True
-        beenden = True
-        Application.Exit()
+        ' Mono's Application.Exit raises FormClosing again, so it is called only on the first pass.
+        If beenden = False Then beenden = True : Application.Exit()
     End Sub
 
     Sub regwriter() 'Zum Registry beschreiben
