@@ -499,7 +499,7 @@ Partial Public Class Form2
         Else
             MsgBox("Text gespeichert.", , "Gespeichert")
         End If
-        inputsavepath = Mid$(inputsavedialog.FileName, 1, InStrRev(inputsavedialog.FileName, "\") - 1)
+        inputsavepath = Mid$(inputsavedialog.FileName, 1, InStrRev(inputsavedialog.FileName, IO.Path.DirectorySeparatorChar) - 1)
         regwriter()
     End Sub
 
@@ -518,7 +518,7 @@ Partial Public Class Form2
         Else
             MsgBox("Text gespeichert.", , "Gespeichert")
         End If
-        outputsavepath = Mid$(outputsavedialog.FileName, 1, InStrRev(outputsavedialog.FileName, "\") - 1)
+        outputsavepath = Mid$(outputsavedialog.FileName, 1, InStrRev(outputsavedialog.FileName, IO.Path.DirectorySeparatorChar) - 1)
         regwriter()
     End Sub
     Private Sub outputload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles outputload.Click
@@ -531,7 +531,7 @@ Partial Public Class Form2
         outputloaddialog.FileName = ""
         outputloaddialog.ShowDialog()
         output.AppendText(My.Computer.FileSystem.ReadAllText(outputloaddialog.FileName, System.Text.Encoding.Default))
-        outputloadpath = Mid$(outputloaddialog.FileName, 1, InStrRev(outputloaddialog.FileName, "\") - 1)
+        outputloadpath = Mid$(outputloaddialog.FileName, 1, InStrRev(outputloaddialog.FileName, IO.Path.DirectorySeparatorChar) - 1)
         regwriter()
 
     End Sub
@@ -545,7 +545,7 @@ Partial Public Class Form2
         inputloaddialog.FileName = ""
         inputloaddialog.ShowDialog()
         input.AppendText(My.Computer.FileSystem.ReadAllText(inputloaddialog.FileName, System.Text.Encoding.Default))
-        inputloadpath = Mid$(inputloaddialog.FileName, 1, InStrRev(inputloaddialog.FileName, "\") - 1)
+        inputloadpath = Mid$(inputloaddialog.FileName, 1, InStrRev(inputloaddialog.FileName, IO.Path.DirectorySeparatorChar) - 1)
         regwriter()
     End Sub
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pause.Click
