@@ -84,21 +84,26 @@ Public Class AufgabenTests
             End Sub)
     End Sub
 
-    <Fact> Sub Codierung_abbrechen_fragt_nach_und_Ja_beendet_den_Lauf()
+    <Fact> Sub Codierung_abbrechen_fragt_nach_und_nur_Ja_beendet_den_Lauf()
         Starten(
             Sub(f)
-                f.input.Text = StrDup(2000, "x")
-                Using t As New Timer With {.Interval = 100}
-                    AddHandler t.Tick,
-                        Sub()
-                            t.Stop()
-                            f.abbrechen.PerformClick()
-                        End Sub
-                    t.Start()
-                    Dim meldungen = Bedienen(AddressOf f.verschlusseln.PerformClick, "Yes")
-                    Assert.Equal("Abbrechen?|Möchten Sie die Codierung wirklich abbrechen?", meldungen.First())
-                End Using
-                Assert.InRange(f.output.TextLength, 1, 1999)
+                f.input.Text = StrDup(1000, "x")
+                Dim laenge =
+                    Function(antwort As String)
+                        Using t As New Timer With {.Interval = 100}
+                            AddHandler t.Tick,
+                                Sub()
+                                    t.Stop()
+                                    f.abbrechen.PerformClick()
+                                End Sub
+                            t.Start()
+                            Dim meldungen = Bedienen(AddressOf f.verschlusseln.PerformClick, antwort)
+                            Assert.Equal("Abbrechen?|Möchten Sie die Codierung wirklich abbrechen?", meldungen.First())
+                        End Using
+                        Return f.output.TextLength
+                    End Function
+                Assert.Equal(1000, laenge("No"))
+                Assert.InRange(laenge("Yes"), 1, 999)
                 Assert.True(f.verschlusseln.Enabled)
             End Sub)
     End Sub

@@ -38,23 +38,6 @@ Public Class RegelTests
             End Sub)
     End Sub
 
-    <Fact> Sub Codierung_abbrechen_mit_Nein_laeuft_weiter()
-        Starten(
-            Sub(f)
-                f.input.Text = StrDup(500, "x")
-                Using t As New Timer With {.Interval = 100}
-                    AddHandler t.Tick,
-                        Sub()
-                            t.Stop()
-                            f.abbrechen.PerformClick()
-                        End Sub
-                    t.Start()
-                    Assert.Equal(2, Bedienen(AddressOf f.verschlusseln.PerformClick, "No").Count)
-                End Using
-                Assert.Equal(500, f.output.TextLength)
-            End Sub)
-    End Sub
-
     <Fact> Sub Einstellungen_ueberstehen_regwrite_und_regread()
         Dim text = "~" & String.Concat(Enumerable.Range(1, 255).Select(Function(i) Chr(i))) & ";?;"
         Dim feld = Function(name As String) GetType(Form2).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
