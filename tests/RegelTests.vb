@@ -56,9 +56,10 @@ Public Class RegelTests
         Starten(
             Sub(f)
                 Assert.Equal({"1", "False", "True", "1", "455", "600", "1", "10", "10", "True", "False", "True", "Microsoft Sans Serif", "12", "01234567", "0", "False", "0", "False", desktop, desktop, desktop, desktop, ""}, Einstellungen(f))
-                For Each box In {f.vordergrund, f.umbruch, f.tooltipbox}
+                For Each box In {f.vordergrund, f.umbruch, f.tooltipbox, f.taskbarbox}
                     Ausloesen(box, "OnClick")
                 Next
+                Assert.Equal("1", Einstellungen(f)(3))
             End Sub)
         Starten(
             Sub(f)
@@ -66,6 +67,7 @@ Public Class RegelTests
                 Assert.True(f.TopMost And f.vordergrund.Checked)
                 Assert.False(f.input.WordWrap Or f.umbruch.Checked)
                 Assert.False(f.ToolTip.Active Or f.tooltipbox.Checked)
+                Assert.False(f.ShowInTaskbar Or f.taskbarbox.Checked)
             End Sub, neu:=False)
     End Sub
 
