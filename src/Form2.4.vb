@@ -62,7 +62,7 @@ Partial Public Class Form2
                 outputloadpath = My.Computer.FileSystem.SpecialDirectories.Desktop
 
             ElseIf cheatbox.Text = "Read Options" Then
-                Dim test As String = My.Computer.Registry.GetValue("HKEY_CLASSES_ROOT\Textlocker\", "regtest", "")
+                Dim test As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "")
                 regread(test)
                 MsgBox(test & vbNewLine & regreadstring, , "<Read Options>")
                 regreadstring = ""
@@ -71,7 +71,7 @@ Partial Public Class Form2
                 ' Registry.GetValue gives Nothing when the key is missing, and VB compares Nothing
                 ' equal to "". A missing key and an empty regtest both count as no saved settings,
                 ' so the defaults are written.
-                If My.Computer.Registry.GetValue("HKEY_CLASSES_ROOT\Textlocker\", "regtest", "") = "" Then
+                If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "") = "" Then
                     startsreg = 1
                     pogrreg = False
                     opacityreg = 1
@@ -253,7 +253,7 @@ Partial Public Class Form2
             ElseIf cheatbox.Text = "Delete Options" Then
                 ' Only regtest is cleared and the other stored values remain. The next Reload
                 ' Options then treats the settings as absent and writes the defaults over them.
-                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Textlocker\", "regtest", "")
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "")
 
             Else
                 ' An unknown command replaces the box text, so the next command has to be typed in

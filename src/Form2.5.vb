@@ -261,7 +261,7 @@ Partial Public Class Form2
         ' there, and a value containing ";?;" shifts every later field.
         regwritetemp = "~" & opacityreg & ";?;" & pogrreg & ";?;" & taskbarreg & ";?;" & startsreg & ";?;" & sizexreg & ";?;" & sizeyreg & ";?;" & windowstatereg & ";?;" & xlocationreg & ";?;" & ylocationreg & ";?;" & umbruchreg & ";?;" & vorderreg & ";?;" & tooltreg & ";?;" & schriftartreg & ";?;" & schriftgrossereg & ";?;" & leistungslistereg & ";?;" & leistungskonfigreg & ";?;" & Leistungreg & ";?;" & textstylereg & ";?;" & audiosignalreg & ";?;" & inputsavepath & ";?;" & inputloadpath & ";?;" & outputsavepath & ";?;" & outputloadpath & ";?;"
         regwrite(regwritetemp)
-        My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Textlocker\", "regtest", regwritestring)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", regwritestring)
         ' regwrite appends to regwritestring rather than replacing it, so the buffer must be
         ' emptied after each save or the next save would carry the old text in front.
         regwritestring = ""
@@ -273,7 +273,7 @@ Partial Public Class Form2
         Dim regtemp As String
         Dim regwritetemp As String
 
-        regwritetemp = My.Computer.Registry.GetValue("HKEY_CLASSES_ROOT\Textlocker\", "regtest", "")
+        regwritetemp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "")
         regread(regwritetemp)
 
         regtemp = regreadstring

@@ -6,8 +6,8 @@ Public Class AufgabenTests
     <Fact> Sub Start_oeffnet_das_Fenster_und_schreibt_beim_ersten_Start_die_Einstellungen()
         Dim ordner = IO.Path.Combine(Registrierung, "start")
         Dim info As New ProcessStartInfo("mono", """" & GetType(Form2).Assembly.Location & """") With {.UseShellExecute = False}
-        info.EnvironmentVariables("MONO_REGISTRY_PATH") = ordner
-        Dim werte = IO.Path.Combine(ordner, "ClassesRoot", "textlocker", "values.xml")
+        info.EnvironmentVariables("HOME") = ordner
+        Dim werte = IO.Path.Combine(ordner, ".mono", "registry", "CurrentUser", "software", "classes", "textlocker", "values.xml")
         Using p = Process.Start(info)
             Dim ende = Now.AddSeconds(30)
             Do Until IO.File.Exists(werte) OrElse p.HasExited OrElse Now > ende

@@ -8,7 +8,7 @@ Imports System.Reflection
 Module Hilfen
 
     ''' <summary>
-    ''' Ein eigener Registry-Ordner, damit die Tests die Einstellungen des Benutzers nicht berühren.
+    ''' Ein eigener Ordner für die Textdateien der Tests und die Einstellungen des Starttests.
     ''' </summary>
     Public ReadOnly Registrierung As String = IO.Path.Combine(IO.Path.GetTempPath(), "textlocker-tests-" & Process.GetCurrentProcess().Id)
 
@@ -18,8 +18,7 @@ Module Hilfen
     ''' schließt das Fenster danach. Gibt zurück, ob aktion selbst das Programm beendet hat.
     ''' </summary>
     Function Starten(aktion As Action(Of Form2), Optional neu As Boolean = True) As Boolean
-        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Registrierung)
-        If neu Then Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree("Textlocker", False)
+        If neu Then Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Classes\Textlocker", False)
         Dim fehler As Exception = Nothing, beendet = False, gelaufen = False
         Dim t As New Threading.Thread(
             Sub()
