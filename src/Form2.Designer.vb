@@ -225,7 +225,7 @@ Partial Class Form2
         Me.passwortbox1.Name = "passwortbox1"
         Me.passwortbox1.Size = New System.Drawing.Size(143, 22)
         Me.passwortbox1.TabIndex = 1
-        Me.passwortbox1.Text = "12345"
+        Me.passwortbox1.Text = ""
         Me.ToolTip.SetToolTip(Me.passwortbox1, resources.GetString("passwortbox1.ToolTip"))
         '
         'zinput

@@ -23,6 +23,7 @@ Public Class AufgabenTests
         Starten(
             Sub(f)
                 f.input.Text = "Hallo Welt"
+                Assert.Equal({"Passwort|Bitte ein Passwort mit mindestens 5 Stellen eingeben."}, Bedienen(AddressOf f.verschlusseln.PerformClick))
                 f.passwortbox1.Text = "geheim"
                 Dim meldungen = Bedienen(AddressOf f.verschlusseln.PerformClick)
                 Assert.Equal(")BRQZ" & Chr(17) & ">LX_", f.output.Text)
@@ -62,6 +63,7 @@ Public Class AufgabenTests
         Starten(
             Sub(f)
                 f.input.Text = StrDup(600, "x")
+                f.passwortbox1.Text = "geheim"
                 Dim stand = -1, angehalten = False, ab = Now
                 Using t As New Timer With {.Interval = 10}
                     AddHandler t.Tick,
@@ -88,6 +90,7 @@ Public Class AufgabenTests
         Starten(
             Sub(f)
                 f.input.Text = StrDup(1000, "x")
+                f.passwortbox1.Text = "geheim"
                 Dim laenge =
                     Function(antwort As String)
                         Using t As New Timer With {.Interval = 100}
@@ -234,6 +237,7 @@ Public Class AufgabenTests
                 Ausloesen(f, "OnSizeChanged")
                 Assert.True(f.input.Visible And f.output.Visible)
                 f.input.Text = "abc"
+                f.passwortbox1.Text = "geheim"
                 f.Timer1.Interval = 500
                 Bedienen(AddressOf f.verschlusseln.PerformClick)
                 Assert.Equal("100%", f.prozentt.Text)
