@@ -243,7 +243,7 @@ Partial Public Class Form2
                 dauer = 0
 
                 Dim inputtext As String
-                inputtext = output.Text
+                inputtext = output.Text.Trim()
                 Dim passwort As String
                 passwort = passwortbox1.Text
                 Dim passwortlen As Integer
@@ -282,7 +282,7 @@ Partial Public Class Form2
                 Do
 
                     k = Asc(Mid$(passwort, c, "1"))
-                    j = Mid$(inputtext, b, 3)
+                    j = Val(Mid$(inputtext, b, 3))
                     a = j - k - passwortlen - c - pwhoch
                     While a <= 0
                         a = a + 255
@@ -346,7 +346,7 @@ Partial Public Class Form2
                                "   © by Paul Muster"
                     End If
 
-                Loop Until b = textlen + 1
+                Loop Until b >= textlen + 1
 
                 If beenden = False Then
                 If InStr(leistungslistereg, 7) = Nothing Then

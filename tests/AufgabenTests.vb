@@ -56,6 +56,14 @@ Public Class AufgabenTests
                 f.input.Clear()
                 Bedienen(AddressOf f.entschlusseln.PerformClick)
                 Assert.Equal("Abc", f.input.Text)
+                ' Ein geladener Code mit Zeilenumbruch am Ende; einer mit falscher Länge und Nicht-Ziffern.
+                f.output.Text = "033065070" & vbCrLf
+                Bedienen(AddressOf f.entschlusseln.PerformClick)
+                Assert.Equal("Abc", f.input.Text)
+                f.output.Text = "0330650x"
+                Bedienen(AddressOf f.entschlusseln.PerformClick)
+                Assert.StartsWith("Ab", f.input.Text)
+                Assert.True(f.verschlusseln.Enabled)
             End Sub)
     End Sub
 
