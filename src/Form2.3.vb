@@ -496,6 +496,8 @@ Partial Public Class Form2
         My.Computer.FileSystem.WriteAllText(inputsavedialog.FileName, input.Text, False)
         If inputsavedialog.FileName = "" Then
             MsgBox("Speichern abgebrochen!", , "Abgebrochen")
+        ElseIf Err.Number <> 0 Then
+            MsgBox("Speichern fehlgeschlagen!", , "Fehler")
         Else
             MsgBox("Text gespeichert.", , "Gespeichert")
         End If
@@ -515,6 +517,8 @@ Partial Public Class Form2
         My.Computer.FileSystem.WriteAllText(outputsavedialog.FileName, output.Text, False)
         If outputsavedialog.FileName = "" Then
             MsgBox("Speichern abgebrochen!", , "Abgebrochen")
+        ElseIf Err.Number <> 0 Then
+            MsgBox("Speichern fehlgeschlagen!", , "Fehler")
         Else
             MsgBox("Text gespeichert.", , "Gespeichert")
         End If

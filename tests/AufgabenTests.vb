@@ -130,6 +130,11 @@ Public Class AufgabenTests
                 f.output.Text = "1"
                 Bedienen(AddressOf f.outputload.PerformClick, datei:=datei)
                 Assert.Equal("1Hallo", f.output.Text)
+                Using IO.File.Open(datei, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+                    For Each knopf In {f.inputsave, f.outputsave}
+                        Assert.Equal({"Fehler|Speichern fehlgeschlagen!"}, Bedienen(AddressOf knopf.PerformClick, datei:=datei))
+                    Next
+                End Using
                 Dim werte = Einstellungen(f)
                 Assert.Equal({ordner, ordner}, {werte(19), werte(22)})
             End Sub)
