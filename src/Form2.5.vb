@@ -454,19 +454,19 @@ Partial Public Class Form2
         Else
             output.Visible = True
             input.Visible = True
-            trestdauer.Visible = True
-            restdauer.Visible = True
-            welle.Visible = True
-            tzeichensek.Visible = True
-            zeit.Visible = True
-            tprozent.Visible = True
-            prozentt.Visible = True
-            tzeichen.Visible = True
-            zeichent.Visible = True
-            output_zeichen.Visible = True
-            zoutput.Visible = True
-            input_zeichen.Visible = True
-            zinput.Visible = True
+            trestdauer.Visible = InStr(leistungslistereg, "0") <> 0
+            restdauer.Visible = InStr(leistungslistereg, "0") <> 0
+            welle.Visible = InStr(leistungslistereg, "0") <> 0
+            tzeichensek.Visible = InStr(leistungslistereg, "1") <> 0
+            zeit.Visible = InStr(leistungslistereg, "1") <> 0
+            tprozent.Visible = InStr(leistungslistereg, "2") <> 0
+            prozentt.Visible = InStr(leistungslistereg, "2") <> 0
+            tzeichen.Visible = InStr(leistungslistereg, "3") <> 0
+            zeichent.Visible = InStr(leistungslistereg, "3") <> 0
+            output_zeichen.Visible = InStr(leistungslistereg, "4") <> 0
+            zoutput.Visible = InStr(leistungslistereg, "4") <> 0
+            input_zeichen.Visible = InStr(leistungslistereg, "5") <> 0
+            zinput.Visible = InStr(leistungslistereg, "5") <> 0
         End If
     End Sub
 

@@ -96,6 +96,7 @@ Public Class RegelTests
                                    New With {.Wert = 0, .Liste = "01234567", .Sichtbar = "012345"}}
                     f.leistung.Value = stufe.Wert
                     Ausloesen(f.leistung, "OnScroll")
+                    f.Width += 1
                     Assert.Equal({stufe.Liste, stufe.Sichtbar}, {haken(), sichtbar()})
                 Next
                 f.ToolStripMenuItem10.PerformClick()
