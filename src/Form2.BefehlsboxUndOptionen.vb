@@ -6,12 +6,7 @@ Partial Public Class Form2
 #Region "Variablen"
 #End Region
 
-    ''' <summary>
-    ''' Despite its name this runs on KeyDown, and only Enter acts. Under On Error Resume Next a
-    ''' failing step is skipped and the following steps still run, so a bad stored value never stops
-    ''' the rest of Reload Options.
-    ''' </summary>
-    Private Sub cheatbox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cheatbox.KeyDown
+    Private Sub cheatbox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cheatbox.KeyDown
         'cheats
         On Error Resume Next
         If e.KeyCode = Keys.Enter Then
@@ -263,18 +258,18 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_sicherheit.Click
+    Private Sub ok_sicherheit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_sicherheit.Click
         seite1.Visible = True
         sicherheit.Visible = False
         optionen.Visible = False
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles text_in_zwischenablage.Click
+    Private Sub text_in_zwischenablage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles text_in_zwischenablage.Click
         My.Computer.Clipboard.SetText(My.Resources.Text)
 
     End Sub
 
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_sichtbarkeit.Scroll
+    Private Sub TrackBar_sichtbarkeit_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_sichtbarkeit.Scroll
         Dim sichtbarkeit As Integer = 0
         sichtbarkeit = 100 - TrackBar_sichtbarkeit.Value
         sichtbarkeit_des_fensters.Text = "Sichtbarkeit des Fensters: " & sichtbarkeit & "%"
@@ -286,11 +281,7 @@ Partial Public Class Form2
         regwriter()
     End Sub
 
-    ''' <summary>
-    ''' This handles Click, not CheckedChanged, so setting Checked from code (as Reload Options
-    ''' does) does not call regwriter. By the time Click fires, Checked already holds the new state.
-    ''' </summary>
-    Private Sub taskbarbox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles taskbarbox.Click
+    Private Sub taskbarbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles taskbarbox.Click
         If taskbarbox.Checked = True Then
             Me.ShowInTaskbar = True
             taskbarreg = True
@@ -302,7 +293,7 @@ Partial Public Class Form2
         regwriter()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pogr.Click
+    Private Sub pogr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pogr.Click
         If pogr.Checked = True Then
             pogrreg = True
             ' Only size and window state are taken here. xlocationreg and ylocationreg are not set
@@ -319,7 +310,7 @@ Partial Public Class Form2
         regwriter()
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vordergrund.Click
+    Private Sub vordergrund_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vordergrund.Click
         If vordergrund.Checked = True Then
             vorderreg = True
             Me.TopMost = True
@@ -331,7 +322,7 @@ Partial Public Class Form2
         regwriter()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tooltipbox.Click
+    Private Sub tooltipbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tooltipbox.Click
         If tooltipbox.Checked = True Then
             tooltreg = True
             ToolTip.Active = True
@@ -343,7 +334,7 @@ Partial Public Class Form2
         regwriter()
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles umbruch.Click
+    Private Sub umbruch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles umbruch.Click
         If umbruch.Checked = True Then
             umbruchreg = True
         Else
@@ -363,7 +354,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles schriftart_waehlen.Click
+    Private Sub schriftart_waehlen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles schriftart_waehlen.Click
         ' The dialog opens with the stored font. Its result is not checked: after Cancel,
         ' Font1.Font is still the font set here, so the same values are saved again.
         Dim neuesfont As New Font(New Font(schriftartreg, schriftgrossereg), textstylereg)
@@ -380,7 +371,7 @@ Partial Public Class Form2
         regwriter()
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_optionen.Click
+    Private Sub ok_optionen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_optionen.Click
         optionen.Visible = False
         seite1.Visible = True
         sicherheit.Visible = False
@@ -390,7 +381,7 @@ Partial Public Class Form2
     ''' The menu is disabled while the advanced panel is open. ok_erweitert restores the menu and
     ''' the hidden views.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles erweitert.Click
+    Private Sub erweitert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles erweitert.Click
         ansicht.Visible = False
         ok_optionen.Visible = False
         MenuStrip1.Enabled = False
@@ -478,7 +469,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub audiosignal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles audiosignal.Click
+    Private Sub audiosignal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles audiosignal.Click
         If audiosignal.Checked Then
             ' Stored explicitly as text, which gives the same "True"/"False" that Boolean
             ' assignment gives elsewhere.
@@ -490,7 +481,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_erweitert.Click
+    Private Sub ok_erweitert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_erweitert.Click
         ' Without the custom box, the list stays as the slider preset last set it.
         If benutzerdefiniert.Checked Then
             ' This turns each checked item back into its index digit. With items 1 and 3 checked

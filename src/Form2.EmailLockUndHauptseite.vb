@@ -411,7 +411,7 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub normal_lock100_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles normal_lock100.Click
+    Private Sub normal_lock100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles normal_lock100.Click
         If normal_lock100.Checked = True Then
             Email_lock100.Checked = False
             input.MaxLength = (1000000)
@@ -423,7 +423,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub Email_lock100_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Email_lock100.Click
+    Private Sub Email_lock100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Email_lock100.Click
         If Email_lock100.Checked = True Then
             normal_lock100.Checked = False
             input.MaxLength = (3000000)
@@ -455,7 +455,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles passwortklartext.CheckedChanged
+    Private Sub passwortklartext_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles passwortklartext.CheckedChanged
         If passwortklartext.Checked = True Then
             passwortbox1.UseSystemPasswordChar = False
             passwortbox2.Visible = False
@@ -552,7 +552,7 @@ Partial Public Class Form2
         inputloadpath = Mid$(inputloaddialog.FileName, 1, InStrRev(inputloaddialog.FileName, IO.Path.DirectorySeparatorChar) - 1)
         regwriter()
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pause.Click
+    Private Sub pause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pause.Click
         pausepic = animationsbild.Image
         animationsbild.Image = My.Resources.Pause()
         stopboolean = True
@@ -561,7 +561,7 @@ Partial Public Class Form2
         animationsbild.Enabled = False
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fortsetzen.Click
+    Private Sub fortsetzen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fortsetzen.Click
         animationsbild.Image = pausepic
         stopboolean = False
         pause.Visible = True
@@ -570,12 +570,12 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub sicherheitb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sicherheit_button.Click
+    Private Sub sicherheit_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sicherheit_button.Click
         seite1.Visible = False
         sicherheit.Visible = True
         optionen.Visible = False
     End Sub
-    Private Sub Form2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles input.KeyDown
+    Private Sub input_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles input.KeyDown
         If e.KeyCode = (Keys.Home) Then
             If cheatbox.Visible = True Then
                 cheatbox.Visible = False

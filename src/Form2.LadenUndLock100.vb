@@ -5,7 +5,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Mono löst Load erneut aus, wenn sich ShowInTaskbar ändert: nur beim ersten Mal ausführen
         Static geladen As Boolean
         If geladen Then Exit Sub

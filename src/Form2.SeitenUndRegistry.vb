@@ -9,7 +9,7 @@ Partial Public Class Form2
     ''' clb1 and its labels are shown. Levels 0..4 keep fewer digits each, and level 4 keeps none.
     ''' In custom mode the list is left as it was.
     ''' </summary>
-    Private Sub benutzerdefiniert_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles benutzerdefiniert.Click
+    Private Sub benutzerdefiniert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles benutzerdefiniert.Click
         If benutzerdefiniert.Checked = True Then
             erwleistungskonfig.Enabled = True
             leistung.Enabled = False
@@ -100,7 +100,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Exactly one of the four group boxes is visible at a time. Every page switch sets all four.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_credits.Click
+    Private Sub ok_credits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_credits.Click
         optionen.Visible = False
         seite1.Visible = True
         sicherheit.Visible = False
@@ -217,7 +217,7 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         optionen.Visible = False
         seite1.Visible = True
@@ -490,7 +490,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Hide and Show are counted calls, so every hide on enter needs the matching show on leave.
     ''' </summary>
-    Private Sub cr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cr.MouseEnter
+    Private Sub cr_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cr.MouseEnter
         System.Windows.Forms.Cursor.Hide()
     End Sub
 
