@@ -157,7 +157,7 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' p counts 1..15 and adds one character per 200 ms tick. At 15, p is set to -1, so the next
+    ''' titelposition counts 1..15 and adds one character per 200 ms tick. At 15, titelposition is set to -1, so the next
     ''' tick reaches 0 and shows the plain title before the cycle starts again. When minimized,
     ''' there is a 3000 ms pause on the full line and a 4000 ms pause on the plain title. Otherwise
     ''' there is a 4000 ms pause on the full line and only 200 ms on the plain title.
@@ -165,43 +165,43 @@ Partial Public Class Form2
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         If WindowState = FormWindowState.Minimized Then
             Timer2.Interval = 200
-            p = p + 1
-            If p = 1 Then Text = "©"
-            If p = 2 Then Text = "© "
-            If p = 3 Then Text = "© b"
-            If p = 4 Then Text = "© by"
-            If p = 5 Then Text = "© by "
-            If p = 6 Then Text = "© by T"
-            If p = 7 Then Text = "© by To"
-            If p = 8 Then Text = "© by Tom"
-            If p = 9 Then Text = "© by Tom "
-            If p = 10 Then Text = "© by Tom B"
-            If p = 11 Then Text = "© by Tom Be"
-            If p = 12 Then Text = "© by Tom Bec"
-            If p = 13 Then Text = "© by Tom Beck"
-            If p = 14 Then Text = "© by Tom Becke"
-            ' Setting p to -1 makes the increment on the next tick land on 0.
-            If p = 15 Then Text = "© by Tom Becker" : p = -1 : Timer2.Interval = 3000
-            If p = 0 Then Text = "Textlocker" : Timer2.Interval = 4000
+            titelposition = titelposition + 1
+            If titelposition = 1 Then Text = "©"
+            If titelposition = 2 Then Text = "© "
+            If titelposition = 3 Then Text = "© b"
+            If titelposition = 4 Then Text = "© by"
+            If titelposition = 5 Then Text = "© by "
+            If titelposition = 6 Then Text = "© by T"
+            If titelposition = 7 Then Text = "© by To"
+            If titelposition = 8 Then Text = "© by Tom"
+            If titelposition = 9 Then Text = "© by Tom "
+            If titelposition = 10 Then Text = "© by Tom B"
+            If titelposition = 11 Then Text = "© by Tom Be"
+            If titelposition = 12 Then Text = "© by Tom Bec"
+            If titelposition = 13 Then Text = "© by Tom Beck"
+            If titelposition = 14 Then Text = "© by Tom Becke"
+            ' Setting titelposition to -1 makes the increment on the next tick land on 0.
+            If titelposition = 15 Then Text = "© by Tom Becker" : titelposition = -1 : Timer2.Interval = 3000
+            If titelposition = 0 Then Text = "Textlocker" : Timer2.Interval = 4000
         Else
             Timer2.Interval = 200
-            p = p + 1
-            If p = 1 Then Text = "Textlocker     ©"
-            If p = 2 Then Text = "Textlocker     © "
-            If p = 3 Then Text = "Textlocker     © b"
-            If p = 4 Then Text = "Textlocker     © by"
-            If p = 5 Then Text = "Textlocker     © by "
-            If p = 6 Then Text = "Textlocker     © by T"
-            If p = 7 Then Text = "Textlocker     © by To"
-            If p = 8 Then Text = "Textlocker     © by Tom"
-            If p = 9 Then Text = "Textlocker     © by Tom "
-            If p = 10 Then Text = "Textlocker     © by Tom B"
-            If p = 11 Then Text = "Textlocker     © by Tom Be"
-            If p = 12 Then Text = "Textlocker     © by Tom Bec"
-            If p = 13 Then Text = "Textlocker     © by Tom Beck"
-            If p = 14 Then Text = "Textlocker     © by Tom Becke"
-            If p = 15 Then Text = "Textlocker     © by Tom Becker" : p = -1 : Timer2.Interval = 4000
-            If p = 0 Then Text = "Textlocker"
+            titelposition = titelposition + 1
+            If titelposition = 1 Then Text = "Textlocker     ©"
+            If titelposition = 2 Then Text = "Textlocker     © "
+            If titelposition = 3 Then Text = "Textlocker     © b"
+            If titelposition = 4 Then Text = "Textlocker     © by"
+            If titelposition = 5 Then Text = "Textlocker     © by "
+            If titelposition = 6 Then Text = "Textlocker     © by T"
+            If titelposition = 7 Then Text = "Textlocker     © by To"
+            If titelposition = 8 Then Text = "Textlocker     © by Tom"
+            If titelposition = 9 Then Text = "Textlocker     © by Tom "
+            If titelposition = 10 Then Text = "Textlocker     © by Tom B"
+            If titelposition = 11 Then Text = "Textlocker     © by Tom Be"
+            If titelposition = 12 Then Text = "Textlocker     © by Tom Bec"
+            If titelposition = 13 Then Text = "Textlocker     © by Tom Beck"
+            If titelposition = 14 Then Text = "Textlocker     © by Tom Becke"
+            If titelposition = 15 Then Text = "Textlocker     © by Tom Becker" : titelposition = -1 : Timer2.Interval = 4000
+            If titelposition = 0 Then Text = "Textlocker"
         End If
     End Sub
 
@@ -472,17 +472,17 @@ Partial Public Class Form2
 
     ''' <summary>
     ''' Shows the text in a one character per tick. Past its end, Mid returns "", so nothing more is
-    ''' added until the credits box is hidden. Resetting xx and the text then lets the next visit
+    ''' added until the credits box is hidden. Resetting creditsposition and the text then lets the next visit
     ''' start from the beginning.
     ''' </summary>
     Private Sub creditstimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles creditstimer.Tick
-        xx = xx + 1
-        cr.AppendText(Mid(a, xx, 1))
+        creditsposition = creditsposition + 1
+        cr.AppendText(Mid(creditstext, creditsposition, 1))
         ' Focus stays on the OK button so the text box never holds a caret.
         ok_credits.Focus()
         ok_credits.Select()
         If cr.Visible = False Then
-            xx = 0
+            creditsposition = 0
             cr.Clear()
             creditstimer.Enabled = False
         End If

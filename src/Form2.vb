@@ -36,9 +36,9 @@ Partial Public Class Form2
     Private stopboolean As Boolean = False
     Private beenden As Boolean = False
     ''' <summary>
-    ''' p starts at -1, not at the Integer default of 0 that closingint, minitimer and xx use.
+    ''' titelposition starts at -1, not at the Integer default of 0 that closingint, minitimer and creditsposition use.
     ''' </summary>
-    Private p As Integer = -1
+    Private titelposition As Integer = -1
     Dim closingint As Integer = 0
 
     ''' <summary>
@@ -58,11 +58,8 @@ Partial Public Class Form2
 
     Dim minitimer As Integer = 0 'ZAHLT DAS TIMER INTERVALL
 
-    ''' <summary>
-    ''' a holds the credits text, which creditstimer types into cr one character a tick.
-    ''' </summary>
-    Private a As String = "Textlocker" & vbCrLf & vbCrLf & "Version: Alpha ~ 0.9.4.2" & vbCrLf & vbCrLf & "© by Tom Becker"
-    Private xx As Integer = 0
+    Private creditstext As String = "Textlocker" & vbCrLf & vbCrLf & "Version: Alpha ~ 0.9.4.2" & vbCrLf & vbCrLf & "© by Tom Becker"
+    Private creditsposition As Integer = 0
 
     Dim opacityreg As String
 
