@@ -118,11 +118,10 @@ Partial Public Class Form2
                     Me.WindowState = windowstatereg
                     pogr.Checked = True
                 Else
-                    Me.Width = "455"
-                    Me.Height = "515"
+                    Me.Width = 455
+                    Me.Height = 515
                     CenterToScreen()
-                    ' 0 is FormWindowState.Normal.
-                    WindowState = 0
+                    WindowState = FormWindowState.Normal
                     pogr.Checked = False
                 End If
 

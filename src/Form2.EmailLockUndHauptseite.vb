@@ -38,7 +38,7 @@ Partial Public Class Form2
                 output.Clear()
                 prozentt.Text = "0%" '########################## PROMILLE
                 progbar.Value = 0 '##############################P-BAR
-                If InStr(leistungslistereg, 6) = Nothing Then
+                If InStr(leistungslistereg, "6") = 0 Then
                     output.AppendText("Text wird verschlüsselt ...")
                 End If
                 Dim countimulti As Integer
@@ -58,7 +58,7 @@ Partial Public Class Form2
                 pwhoch = 0
 
                 Do
-                    pwhoch = pwhoch + Asc(Mid$(passwort, i, "1"))
+                    pwhoch = pwhoch + Asc(Mid$(passwort, i, 1))
                     i = i + 1
                 Loop Until (i = passwortlen + 1)
 
@@ -84,8 +84,8 @@ Partial Public Class Form2
                 k = 0
 
                 Do
-                    k = Asc(Mid$(passwort, c, "1"))
-                    j = Asc(Mid$(inputtext, b, "1"))
+                    k = Asc(Mid$(passwort, c, 1))
+                    j = Asc(Mid$(inputtext, b, 1))
                     a = j + k + passwortlen + c + pwhoch
                     While a >= 256
                         a = a - 255
@@ -96,7 +96,7 @@ Partial Public Class Form2
                     ElseIf Len(rest) = 2 Then
                         rest = "0" & rest
                     End If
-                    If InStr(leistungslistereg, 6) <> Nothing Then
+                    If InStr(leistungslistereg, "6") <> 0 Then
                         output.AppendText(rest)
                     End If
                     codetext = codetext & rest
@@ -156,7 +156,7 @@ Partial Public Class Form2
                 Loop Until b = textlen + 1
 
                 If beenden = False Then
-                If InStr(leistungslistereg, 6) = Nothing Then
+                If InStr(leistungslistereg, "6") = 0 Then
                     output.Text = codetext '################## CODE SPEICHERN
                 End If
                 prozentt.Text = "100%"
@@ -233,7 +233,7 @@ Partial Public Class Form2
                 prozentt.Text = "0%" '########################## PROMILLE
                 progbar.Value = 0 '##################################
 
-                If InStr(leistungslistereg, 7) = Nothing Then
+                If InStr(leistungslistereg, "7") = 0 Then
                     input.AppendText("Text wird entschlüsselt ...")
                 End If
 
@@ -254,7 +254,7 @@ Partial Public Class Form2
                 pwhoch = 0
 
                 Do
-                    pwhoch = pwhoch + Asc(Mid$(passwort, i, "1"))
+                    pwhoch = pwhoch + Asc(Mid$(passwort, i, 1))
                     i = i + 1
                 Loop Until (i = passwortlen + 1)
 
@@ -281,13 +281,13 @@ Partial Public Class Form2
 
                 Do
 
-                    k = Asc(Mid$(passwort, c, "1"))
+                    k = Asc(Mid$(passwort, c, 1))
                     j = Val(Mid$(inputtext, b, 3))
                     a = j - k - passwortlen - c - pwhoch
                     While a <= 0
                         a = a + 255
                     End While
-                    If InStr(leistungslistereg, 7) <> Nothing Then
+                    If InStr(leistungslistereg, "7") <> 0 Then
                         input.AppendText(Chr(a))
                     End If
 
@@ -349,7 +349,7 @@ Partial Public Class Form2
                 Loop Until b >= textlen + 1
 
                 If beenden = False Then
-                If InStr(leistungslistereg, 7) = Nothing Then
+                If InStr(leistungslistereg, "7") = 0 Then
                     input.Text = codetext '################## CODE SPEICHERN
                 End If
                 prozentt.Text = "100%"
@@ -414,24 +414,24 @@ Partial Public Class Form2
     Private Sub normal_lock100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles normal_lock100.Click
         If normal_lock100.Checked = True Then
             Email_lock100.Checked = False
-            input.MaxLength = (1000000)
-            output.MaxLength = (1000000)
+            input.MaxLength = 1000000
+            output.MaxLength = 1000000
         Else
             Email_lock100.Checked = True
-            input.MaxLength = (3000000)
-            output.MaxLength = (3000000)
+            input.MaxLength = 3000000
+            output.MaxLength = 3000000
         End If
     End Sub
 
     Private Sub Email_lock100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Email_lock100.Click
         If Email_lock100.Checked = True Then
             normal_lock100.Checked = False
-            input.MaxLength = (3000000)
-            output.MaxLength = (3000000)
+            input.MaxLength = 3000000
+            output.MaxLength = 3000000
         Else
             normal_lock100.Checked = True
-            input.MaxLength = (1000000)
-            output.MaxLength = (1000000)
+            input.MaxLength = 1000000
+            output.MaxLength = 1000000
         End If
     End Sub
     Private Sub input_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles input.TextChanged
@@ -470,7 +470,7 @@ Partial Public Class Form2
     Private Sub abbrechen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles abbrechen.Click
         Dim antwort As Integer
         antwort = MsgBox("Möchten Sie die Codierung wirklich abbrechen?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Abbrechen?")
-        If antwort = 6 Then
+        If antwort = MsgBoxResult.Yes Then
             If stopboolean = True Then
                 stopboolean = False
                 abbrechenboolean = True

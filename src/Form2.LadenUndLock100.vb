@@ -16,7 +16,7 @@ Partial Public Class Form2
 
         ' ====================================================
         'Überprüfen, ob Textlocker.exe zum ersten Mal gestartet wurde
-        regtest = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\" & Nothing, "regtest", "")
+        regtest = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "")
         regtest2 = Mid(regtest, 1, 1)
         If regtest = "" Or regtest2 <> "ÿ" Then
             'Falls nicht, Standardeinstellungen in Registry schreiben

@@ -352,7 +352,7 @@ Partial Public Class Form2
         ' w is the sum of the character codes of config. It is part of every shift, so changing
         ' any character of config changes all stored data.
         Do
-            w = w + Asc(Mid(config, x, "1"))
+            w = w + Asc(Mid(config, x, 1))
             x = x + 1
         Loop Until x = lenag + 1
         lenan1 = Len(input1)
@@ -366,9 +366,9 @@ Partial Public Class Form2
         ' Do ... Loop Until runs the body once before testing, so an empty input still reaches
         ' Asc(Mid(...)) on an empty string.
         Do
-            o = Asc(Mid(config, y, "1"))
+            o = Asc(Mid(config, y, 1))
             Dim m1 As Integer
-            m1 = Asc(Mid(input1, z, "1"))
+            m1 = Asc(Mid(input1, z, 1))
 
             ' Total shift = key character code o + key length + key position y + w. Example:
             ' stored code 245 with a shift of 300 gives -55. One addition of 255 gives 200.
@@ -402,7 +402,7 @@ Partial Public Class Form2
         w = 0
 
         Do
-            w = w + Asc(Mid(config, x, "1"))
+            w = w + Asc(Mid(config, x, 1))
             x = x + 1
         Loop Until x = lenag + 1
         lenan2 = Len(input2)
@@ -414,9 +414,9 @@ Partial Public Class Form2
         i = 2
 
         Do
-            o = Asc(Mid(config, y, "1"))
+            o = Asc(Mid(config, y, 1))
             Dim m2 As Integer
-            m2 = Asc(Mid(input2, z, "1"))
+            m2 = Asc(Mid(input2, z, 1))
 
             ' Example: code 200 with a shift of 300 gives 500. One subtraction of 255 gives 245,
             ' which regread maps back to 200. Wrapping by 255 instead of 256 keeps results from
