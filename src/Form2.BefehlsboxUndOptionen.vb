@@ -29,9 +29,6 @@ Partial Public Class Form2
             ElseIf cheatbox.Text = "Save Options" Then
                 regwriter()
             ElseIf cheatbox.Text = "Reset Options" Then
-                ' This only resets the held values. Neither the registry nor the controls change
-                ' until regwriter runs (Save Options or any option click) or Reload Options
-                ' applies them.
                 startsreg = 1
                 pogrreg = False
                 opacityreg = 1
@@ -63,9 +60,6 @@ Partial Public Class Form2
                 regreadstring = ""
 
             ElseIf cheatbox.Text = "Reload Options" Then
-                ' Registry.GetValue gives Nothing when the key is missing, and VB compares Nothing
-                ' equal to "". A missing key and an empty regtest both count as no saved settings,
-                ' so the defaults are written.
                 If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "") = "" Then
                     startsreg = 1
                     pogrreg = False
@@ -93,8 +87,6 @@ Partial Public Class Form2
                     regwriter()
                 Else
                     regreader()
-                    ' String plus number converts to a number, so a stored "3" becomes 4 and is
-                    ' written back as text.
                     startsreg = startsreg + 1
                     regwriter()
                 End If
@@ -110,8 +102,6 @@ Partial Public Class Form2
 
                 'Position
                 If pogrreg = "True" Then
-                    ' The stored size, place and state apply only if position memory was saved as
-                    ' on. Otherwise the window gets a fixed size and is centred.
                     Me.Width = sizexreg
                     Me.Height = sizeyreg
                     Me.Location = New Point(xlocationreg, ylocationreg)
@@ -180,8 +170,6 @@ Partial Public Class Form2
                     leistung.Enabled = True
                     benutzerdefiniert.Checked = False
                 End If
-                ' This covers indices 0 through 7, so clb1 needs at least eight items. A digit
-                ' anywhere in the list ticks its item. For "0267", items 0, 2, 6 and 7 are ticked.
                 Dim b As Integer = -1
                 Do
                     b = b + 1
@@ -245,13 +233,9 @@ Partial Public Class Form2
                 End If
 
             ElseIf cheatbox.Text = "Delete Options" Then
-                ' Only regtest is cleared and the other stored values remain. The next Reload
-                ' Options then treats the settings as absent and writes the defaults over them.
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "")
 
             Else
-                ' An unknown command replaces the box text, so the next command has to be typed in
-                ' full.
                 cheatbox.Text = "Unknown Parameter"
             End If
         End If
@@ -272,9 +256,6 @@ Partial Public Class Form2
         Dim sichtbarkeit As Integer = 0
         sichtbarkeit = 100 - TrackBar_sichtbarkeit.Value
         sichtbarkeit_des_fensters.Text = "Sichtbarkeit des Fensters: " & sichtbarkeit & "%"
-        ' The 0.01 is taken off the live opacity only. The stored value keeps the plain fraction,
-        ' so loading applies the same offset again. For bar value 30: Opacity 0.69, opacityreg
-        ' "0.7".
         Me.Opacity = sichtbarkeit / 100 - 0.01
         opacityreg = sichtbarkeit / 100
         regwriter()
@@ -295,12 +276,8 @@ Partial Public Class Form2
     Private Sub pogr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pogr.Click
         If pogr.Checked = True Then
             pogrreg = True
-            ' Only size and window state are taken here. xlocationreg and ylocationreg are not set
-            ' by this handler.
             sizexreg = Me.Width
             sizeyreg = Me.Height
-            ' GetHashCode of an enum returns its underlying integer: Normal 0, Minimized 1,
-            ' Maximized 2.
             windowstatereg = Me.WindowState.GetHashCode
         Else
             pogrreg = False
@@ -342,7 +319,6 @@ Partial Public Class Form2
 
         regwriter()
 
-        ' This compares the text form just stored from the Boolean.
         If umbruchreg = "True" Then
             input.WordWrap = True
             input.ScrollBars = ScrollBars.Vertical
@@ -354,8 +330,6 @@ Partial Public Class Form2
     End Sub
 
     Private Sub schriftart_waehlen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles schriftart_waehlen.Click
-        ' The dialog opens with the stored font. Its result is not checked: after Cancel,
-        ' Font1.Font is still the font set here, so the same values are saved again.
         Dim neuesfont As New Font(New Font(schriftartreg, schriftgrossereg), textstylereg)
         Font1.Font = neuesfont
         Font1.ShowDialog()
@@ -364,7 +338,6 @@ Partial Public Class Form2
         output.Font = Me.Font1.Font
 
         schriftartreg = beispieltext.Font.Name
-        ' Font.Size is in points, so the stored text can hold a fraction, such as "10.5".
         schriftgrossereg = beispieltext.Font.Size
         textstylereg = Me.Font1.Font.Style
         regwriter()
@@ -376,10 +349,6 @@ Partial Public Class Form2
         sicherheit.Visible = False
     End Sub
 
-    ''' <summary>
-    ''' The menu is disabled while the advanced panel is open. ok_erweitert restores the menu and
-    ''' the hidden views.
-    ''' </summary>
     Private Sub erweitert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles erweitert.Click
         ansicht.Visible = False
         ok_optionen.Visible = False
@@ -388,10 +357,6 @@ Partial Public Class Form2
 
     End Sub
 
-    ''' <summary>
-    ''' Each level keeps fewer statistics. Level 0 keeps all eight digits and level 4 keeps none.
-    ''' Any other value leaves the list unchanged, though the level itself is still stored.
-    ''' </summary>
     Private Sub leistung_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles leistung.Scroll
         leistungskonfigreg = leistung.Value
         If leistung.Value = 0 Then
@@ -409,7 +374,6 @@ Partial Public Class Form2
         If leistung.Value = 4 Then
             leistungslistereg = ""
         End If
-        ' The new list is saved before the ticks and labels are updated from it.
         regwriter()
 
         Dim b As Integer = -1
@@ -470,8 +434,6 @@ Partial Public Class Form2
 
     Private Sub audiosignal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles audiosignal.Click
         If audiosignal.Checked Then
-            ' Stored explicitly as text, which gives the same "True"/"False" that Boolean
-            ' assignment gives elsewhere.
             audiosignalreg = "True"
         Else
             audiosignalreg = "False"
@@ -481,11 +443,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub ok_erweitert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_erweitert.Click
-        ' Without the custom box, the list stays as the slider preset last set it.
         If benutzerdefiniert.Checked Then
-            ' This turns each checked item back into its index digit. With items 1 and 3 checked
-            ' the list becomes "13". Items with equal text would each add their index. zle is
-            ' reset so every checked item counts from index 0 again.
             Dim zle As Integer = -1
             leistungslistereg = ""
             For Each checkedItem In clb1.CheckedItems
@@ -550,9 +508,6 @@ Partial Public Class Form2
         GroupBox7.Visible = False
     End Sub
 
-    ''' <summary>
-    ''' The indexes here match the digits stored in leistungslistereg.
-    ''' </summary>
     Private Sub clb1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clb1.SelectedIndexChanged
         If clb1.SelectedIndex = 0 Then
             erklarung.Text = "Diese Option bestimmt ob die Restdauer angezeigt werden soll. Die Restdaueranzeige im Fenstertitel bleibt unbeeinflusst."

@@ -4,11 +4,6 @@ Imports System.Threading
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' leistungslistereg is a string of digits. Digit n present means statistic n is checked in
-    ''' clb1 and its labels are shown. Levels 0..4 keep fewer digits each, and level 4 keeps none.
-    ''' In custom mode the list is left as it was.
-    ''' </summary>
     Private Sub benutzerdefiniert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles benutzerdefiniert.Click
         If benutzerdefiniert.Checked = True Then
             erwleistungskonfig.Enabled = True
@@ -33,8 +28,6 @@ Partial Public Class Form2
             If leistung.Value = 4 Then
                 leistungslistereg = ""
             End If
-            ' i runs 0..7, so clb1 must hold at least eight items. The integer i is converted to
-            ' text for InStr, so this only works while indices stay single digits.
             Dim i As Integer = -1
             Do
                 i += 1
@@ -45,8 +38,6 @@ Partial Public Class Form2
                 End If
             Loop Until i = 7
         End If
-        ' The list is saved before the labels are updated, so it is stored even if the user closes
-        ' right after.
         regwriter()
         '####################
         If InStr(leistungslistereg, 0) = 0 Then
@@ -97,9 +88,6 @@ Partial Public Class Form2
     End Sub
 
 
-    ''' <summary>
-    ''' Exactly one of the four group boxes is visible at a time. Every page switch sets all four.
-    ''' </summary>
     Private Sub ok_credits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_credits.Click
         optionen.Visible = False
         seite1.Visible = True
@@ -142,9 +130,6 @@ Partial Public Class Form2
         creditstimer.Enabled = True
     End Sub
 
-    ''' <summary>
-    ''' Runs once: clears the statistics, then hands the title to Timer2 and turns itself off.
-    ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         prozentt.Text = ""
         zeichent.Text = ""
@@ -156,12 +141,6 @@ Partial Public Class Form2
         Timer1.Enabled = False
     End Sub
 
-    ''' <summary>
-    ''' titelposition counts 1..15 and adds one character per 200 ms tick. At 15, titelposition is set to -1, so the next
-    ''' tick reaches 0 and shows the plain title before the cycle starts again. When minimized,
-    ''' there is a 3000 ms pause on the full line and a 4000 ms pause on the plain title. Otherwise
-    ''' there is a 4000 ms pause on the full line and only 200 ms on the plain title.
-    ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         If WindowState = FormWindowState.Minimized Then
             Timer2.Interval = 200
@@ -180,7 +159,6 @@ Partial Public Class Form2
             If titelposition = 12 Then Text = "© by Tom Bec"
             If titelposition = 13 Then Text = "© by Tom Beck"
             If titelposition = 14 Then Text = "© by Tom Becke"
-            ' Setting titelposition to -1 makes the increment on the next tick land on 0.
             If titelposition = 15 Then Text = "© by Tom Becker" : titelposition = -1 : Timer2.Interval = 3000
             If titelposition = 0 Then Text = "Textlocker" : Timer2.Interval = 4000
         Else
@@ -206,9 +184,6 @@ Partial Public Class Form2
     End Sub
 
 
-    ''' <summary>
-    ''' minitimer cycles 1, 2, 3, 1, ...
-    ''' </summary>
     Private Sub mini_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mini.Tick
         If minitimer = 3 Then
             minitimer = 0
@@ -224,19 +199,14 @@ Partial Public Class Form2
         sicherheit.Visible = False
         Credits.Visible = False
 
-        ' Text is cleared before the form goes away.
         Me.input.Clear()
         Me.output.Clear()
 
-        ' closingint makes sure the window state is captured only on the first close attempt.
-        ' GetHashCode of the enum gives its integer value, which is stored as text.
         If closingint = 0 Then
             windowstatereg = WindowState.GetHashCode
             closingint = 1
         End If
 
-        ' The window is set back to Normal first, so the stored size and location are the normal
-        ' bounds and not those of a maximized or minimized window.
         If pogr.Checked = True Then
             WindowState = FormWindowState.Normal
             sizexreg = Me.Width
@@ -247,23 +217,16 @@ Partial Public Class Form2
         regwriter()
         stopboolean = False
         abbrechenboolean = True
-        ' Mono's Application.Exit raises FormClosing again, so it is called only on the first pass.
+        'Monos Application.Exit löst FormClosing erneut aus: nur beim ersten Durchlauf aufrufen
         If beenden = False Then beenden = True : Application.Exit()
     End Sub
 
     Sub regwriter() 'Zum Registry beschreiben
-        ' Errors are ignored, so if the registry write fails the settings are not saved and no
-        ' message appears.
         On Error Resume Next
         Dim regwritetemp As String
-        ' Layout is "~", then 23 fields, each followed by ";?;". regreader reads them back in
-        ' exactly this order. Adding, removing or reordering a field here needs the same change
-        ' there, and a value containing ";?;" shifts every later field.
         regwritetemp = "~" & opacityreg & ";?;" & pogrreg & ";?;" & taskbarreg & ";?;" & startsreg & ";?;" & sizexreg & ";?;" & sizeyreg & ";?;" & windowstatereg & ";?;" & xlocationreg & ";?;" & ylocationreg & ";?;" & umbruchreg & ";?;" & vorderreg & ";?;" & tooltreg & ";?;" & schriftartreg & ";?;" & schriftgrossereg & ";?;" & leistungslistereg & ";?;" & leistungskonfigreg & ";?;" & Leistungreg & ";?;" & textstylereg & ";?;" & audiosignalreg & ";?;" & inputsavepath & ";?;" & inputloadpath & ";?;" & outputsavepath & ";?;" & outputloadpath & ";?;"
         regwrite(regwritetemp)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", regwritestring)
-        ' regwrite appends to regwritestring rather than replacing it, so the buffer must be
-        ' emptied after each save or the next save would carry the old text in front.
         regwritestring = ""
     End Sub
 
@@ -278,12 +241,7 @@ Partial Public Class Form2
 
         regtemp = regreadstring
 
-        ' Drops the leading "~" marker before splitting.
         regtemp = Mid(regtemp, 2)
-        ' Each field is the text before the next ";?;", and the following line cuts that field and
-        ' its separator away. If no separator is left, InStr gives 0, Mid gets a length of -1 and
-        ' raises an error. On Error Resume Next then skips that assignment, so the field keeps its
-        ' previous value.
         opacityreg = Mid(regtemp, 1, InStr(regtemp, ";?;") - 1)
         regtemp = Mid(regtemp, InStr(regtemp, ";?;") + 3)
         pogrreg = Mid(regtemp, 1, InStr(regtemp, ";?;") - 1)
@@ -330,14 +288,9 @@ Partial Public Class Form2
         regtemp = Mid(regtemp, InStr(regtemp, ";?;") + 3)
         outputloadpath = Mid(regtemp, 1, InStr(regtemp, ";?;") - 1)
         regtemp = Mid(regtemp, InStr(regtemp, ";?;") + 3)
-        ' Same rule as in regwriter: regread appends, so the buffer is emptied after use.
         regreadstring = ""
     End Sub
 
-    ''' <summary>
-    ''' Reverses regwrite. Both must use the same config string and the same shift formula, or
-    ''' stored settings come back garbled. The result is appended to regreadstring, not assigned.
-    ''' </summary>
     Public Sub regread(ByVal input) 'Routine, um Text zu dechiffrieren
         Dim input1 As String, lenag As Integer, lenan1 As Integer, x As Integer, y As Integer, z As Integer, w As Integer, u As Integer, v As Integer, i As Integer, o As Integer
         input1 = CStr(input)
@@ -349,8 +302,6 @@ Partial Public Class Form2
         x = 1
         w = 0
 
-        ' w is the sum of the character codes of config. It is part of every shift, so changing
-        ' any character of config changes all stored data.
         Do
             w = w + Asc(Mid(config, x, 1))
             x = x + 1
@@ -363,15 +314,11 @@ Partial Public Class Form2
         v = 1
         i = 2
 
-        ' Do ... Loop Until runs the body once before testing, so an empty input still reaches
-        ' Asc(Mid(...)) on an empty string.
         Do
             o = Asc(Mid(config, y, 1))
             Dim m1 As Integer
             m1 = Asc(Mid(input1, z, 1))
 
-            ' Total shift = key character code o + key length + key position y + w. Example:
-            ' stored code 245 with a shift of 300 gives -55. One addition of 255 gives 200.
             m1 = m1 - o - lenag - y - w
             Do While m1 <= 0
                 m1 = m1 + 255
@@ -379,17 +326,12 @@ Partial Public Class Form2
             regreadstring = regreadstring & Chr(m1)
             y = y + 1
 
-            ' y cycles 1..lenag, so the key repeats every lenag characters.
             If y - 1 >= lenag Then y = 1
 
             z = z + 1
         Loop Until z = lenan1 + 1
     End Sub
 
-    ''' <summary>
-    ''' Shifts each character by the same amount regread subtracts, wrapping into 1..255. The result
-    ''' is appended to regwritestring.
-    ''' </summary>
     Public Sub regwrite(ByVal input) 'Routine, um Text zu chiffrieren
         Dim input2 As String, lenag As Integer, lenan2 As Integer, x As Integer, y As Integer, z As Integer, w As Integer, u As Integer, v As Integer, i As Integer, o As Integer
         input2 = CStr(input)
@@ -418,9 +360,6 @@ Partial Public Class Form2
             Dim m2 As Integer
             m2 = Asc(Mid(input2, z, 1))
 
-            ' Example: code 200 with a shift of 300 gives 500. One subtraction of 255 gives 245,
-            ' which regread maps back to 200. Wrapping by 255 instead of 256 keeps results from
-            ' reaching 0.
             m2 = m2 + o + lenag + y + w
             Do While m2 >= 256
                 m2 = m2 - 255
@@ -470,15 +409,9 @@ Partial Public Class Form2
         End If
     End Sub
 
-    ''' <summary>
-    ''' Shows the text in a one character per tick. Past its end, Mid returns "", so nothing more is
-    ''' added until the credits box is hidden. Resetting creditsposition and the text then lets the next visit
-    ''' start from the beginning.
-    ''' </summary>
     Private Sub creditstimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles creditstimer.Tick
         creditsposition = creditsposition + 1
         cr.AppendText(Mid(creditstext, creditsposition, 1))
-        ' Focus stays on the OK button so the text box never holds a caret.
         ok_credits.Focus()
         ok_credits.Select()
         If cr.Visible = False Then
@@ -487,9 +420,6 @@ Partial Public Class Form2
             creditstimer.Enabled = False
         End If
     End Sub
-    ''' <summary>
-    ''' Hide and Show are counted calls, so every hide on enter needs the matching show on leave.
-    ''' </summary>
     Private Sub cr_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cr.MouseEnter
         System.Windows.Forms.Cursor.Hide()
     End Sub
