@@ -234,10 +234,10 @@ Partial Public Class Form2
 
         On Error Resume Next
         Dim regtemp As String
-        Dim regwritetemp As String
+        Dim regreadtemp As String
 
-        regwritetemp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "")
-        regread(regwritetemp)
+        regreadtemp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Classes\Textlocker\", "regtest", "")
+        regread(regreadtemp)
 
         regtemp = regreadstring
 
